@@ -49,7 +49,6 @@ Public Class AboutTests
             Assert.Contains("Assembly Name: RomanNumeralConverter", Find(Of RichTextBox)(dialog, "RichTextBox2").Text)
             Dim loaded As ListBox = Find(Of ListBox)(dialog, "listassemblies")
             Assert.Contains(loaded.Items.Cast(Of Object), Function(item) item.ToString().StartsWith("RomanNumeralConverter,"))
-            dialog.Close()
         End Using
     End Sub
 End Class
