@@ -4,7 +4,7 @@ Public Class About
     ''' Every field comes from the assembly attributes, so editing assembly info changes this dialog
     ''' without touching this code.
     ''' </summary>
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Set up the dialog text at runtime according to the application's assembly information.
 
         'About Tab
